@@ -1,0 +1,4 @@
+Partial Class RPO4BrareNor
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class RPrint4BrareNor
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

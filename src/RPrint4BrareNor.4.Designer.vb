@@ -1,0 +1,4 @@
+Partial Class RPrint4BrareNor
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
