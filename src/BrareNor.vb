@@ -332,7 +332,7 @@ Public Class BrareNor : Implements IPOPrint
 
                 ' The logo is optional. A missing file leaves the picture box empty.
                 ' Bitmap.FromFile keeps the file open for as long as the image is alive.
-                imgPath = System.Web.HttpContext.Current.Server.MapPath("\Shopaid\images\PurchaseOrderLogo.jpg")
+                imgPath = System.Web.HttpContext.Current.Server.MapPath("/Shopaid/images/PurchaseOrderLogo.jpg")
 
                 If System.IO.File.Exists(imgPath) Then
                     Xtrareport.XrPictureBox1.Image = System.Drawing.Bitmap.FromFile(imgPath)
@@ -427,7 +427,7 @@ Public Class BrareNor : Implements IPOPrint
 
                 ' The footer text is read from print.txt. When the file is missing, the footer
                 ' label is cleared. The logo path variable is reused for this file.
-                imgPath = System.Web.HttpContext.Current.Server.MapPath("\shopaid\poprint\print.txt")
+                imgPath = System.Web.HttpContext.Current.Server.MapPath("/shopaid/poprint/print.txt")
 
                 If Not System.IO.File.Exists(imgPath) Then
                     Xtrareport.XrLabelText.Text = ""
