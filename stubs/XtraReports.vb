@@ -9,6 +9,7 @@ Imports DevExpress.XtraPrinting
 Namespace DevExpress.XtraReports.UI
 
     Public Class XRControl
+        Implements ISupportInitialize
         Public Property Name As String
         Public Property Text As String = ""
         Public Property Location As Point
@@ -22,6 +23,12 @@ Namespace DevExpress.XtraReports.UI
         Public ReadOnly Property StylePriority As New StylePriority
         Public ReadOnly Property Controls As New List(Of XRControl)
         Public ReadOnly Property DataBindings As New XRBindingCollection
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
     End Class
 
     Public Class StylePriority
@@ -59,14 +66,7 @@ Namespace DevExpress.XtraReports.UI
 
     Public Class XRTable
         Inherits XRControl
-        Implements ISupportInitialize
         Public ReadOnly Property Rows As New List(Of XRTableRow)
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
     End Class
 
     Public Class XRPictureBox
@@ -80,14 +80,7 @@ Namespace DevExpress.XtraReports.UI
 
     Public Class XRRichText
         Inherits XRControl
-        Implements ISupportInitialize
         Public Property SerializableRtfString As String
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
     End Class
 
     Public Class Band

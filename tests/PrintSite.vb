@@ -43,10 +43,10 @@ Friend Module PrintSite
         End Using
     End Sub
 
-    ''' <summary>A store without options: brand, address 1 to 3, city, pincode, landline, mobile, TIN, CST.</summary>
+    ''' <summary>A store with a precision of 3 and no options: brand, address 1 to 3, city, pincode, landline, mobile, TIN, CST.</summary>
     Public Sub AddStore(ByVal code As Integer, ByVal ParamArray fields() As String)
         Exec("DELETE FROM store WHERE storecode = @p0; DELETE FROM storeoption WHERE storecode = @p0", code)
-        Exec("INSERT INTO store VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, 2)", {CObj(code)}.Concat(fields).ToArray())
+        Exec("INSERT INTO store VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, 3)", {CObj(code)}.Concat(fields).ToArray())
     End Sub
 
     ''' <summary>A supplier: name, address 1 to 3, city, pincode, landline, mobile, TIN, CST.</summary>

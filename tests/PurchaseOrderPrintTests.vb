@@ -23,7 +23,7 @@ Public Class PurchaseOrderPrintTests
         Assert.Contains("XrCellToSuppAddress: Supplier Co, " & vbCrLf & "4 Dock St," & vbCrLf & "Estate," & vbCrLf &
                         "Chennai- 600020" & vbCrLf & " Phone No : 9500" & vbCrLf & NewLine, output)
         Assert.Contains("CellNoofItems: 3" & NewLine & "XrTotQty: 10" & NewLine, output)
-        Assert.Contains("lblTotalvat: 66.58" & NewLine & "XrTotAmount: 581.50" & NewLine, output)
+        Assert.Contains("lblTotalvat: 66.580" & NewLine & "XrTotAmount: 581.500" & NewLine, output)
         Assert.EndsWith("1 | EAN1 | T1 | Tea | 2 | PKT | 10.00 | VAT 5% | 5 | 20.00 | 12.00 | 10.50" & NewLine &
                         "2 | EAN2 | T2 | Sugar | 3 | KG | 20.50 | VAT 5% | 5 | 61.50 | 25.00 | 21.00" & NewLine &
                         "3 | EAN3 | T3 | Soap | 5 | PCS | 100.00 | VAT 12.5% | 12.5 | 500.00 | 120.00 | 101.00" & NewLine, output)
