@@ -35,17 +35,11 @@ Public Class POPrintHost
         Dim report As XtraReport = CType(result, XtraReport)
         Dim text As New StringBuilder()
         Dim boundCells As New List(Of XRControl)
-        Dim items As DetailReportBand = Nothing
         For Each band As Band In report.Bands
             WriteControl(band, text, boundCells)
-            If TypeOf band Is DetailReportBand Then
-                items = CType(band, DetailReportBand)
-                For Each inner As Band In items.Bands
-                    WriteControl(inner, text, boundCells)
-                Next
-            End If
         Next
         If report.Watermark.Text <> "" Then text.AppendLine("Watermark: " & report.Watermark.Text)
+        Dim items As DetailReportBand = report.Bands.OfType(Of DetailReportBand)().Single()
         For Each row As DataRow In CType(items.DataSource, DataSet).Tables(items.DataMember).Rows
             Dim values As New List(Of String)
             For Each cell As XRControl In boundCells
@@ -67,6 +61,11 @@ Public Class POPrintHost
         For Each child As XRControl In control.Controls
             WriteControl(child, text, boundCells)
         Next
+        If TypeOf control Is DetailReportBand Then
+            For Each inner As Band In CType(control, DetailReportBand).Bands
+                WriteControl(inner, text, boundCells)
+            Next
+        End If
         If TypeOf control Is XRTable Then
             For Each row As XRTableRow In CType(control, XRTable).Rows
                 For Each cell As XRTableCell In row.Cells

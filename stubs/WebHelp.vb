@@ -30,7 +30,7 @@ Namespace Fennoren.Web.Help
                 For i As Integer = 0 To values.Length - 1
                     Dim param As DbParameter = cmd.CreateParameter()
                     param.ParameterName = "p" & i
-                    param.Value = values(i)
+                    param.Value = If(values(i), DBNull.Value)
                     cmd.Parameters.Add(param)
                 Next
                 Return cmd.ExecuteScalar()

@@ -30,16 +30,7 @@ Friend Module PrintSite
     Public Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
         Using con As DbConnection = Helper.GetConnection()
             con.Open()
-            Using cmd As DbCommand = con.CreateCommand()
-                cmd.CommandText = sql
-                For i As Integer = 0 To values.Length - 1
-                    Dim param As DbParameter = cmd.CreateParameter()
-                    param.ParameterName = "p" & i
-                    param.Value = If(values(i), DBNull.Value)
-                    cmd.Parameters.Add(param)
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
+            Helper.Scalar(con, Nothing, sql, values)
         End Using
     End Sub
 
