@@ -155,84 +155,88 @@ Public Class BrareNor : Implements IPOPrint
                         Throw New ApplicationException(StringMsg & " " & "-" & " " & "ssp_GetStoreDetails4PrintOut")
                     End If
                 End If
-                StoreNode = dtStore.DocumentElement.SelectSingleNode("//StoreDetails/Store")
-                ' The brand name takes priority. An empty brand falls back to the client name from
-                ' setup.
-                If StoreNode.Attributes("StoreBrandName").Value <> "" Then
-                    StoreName = StoreNode.Attributes("StoreBrandName").Value
-                Else
-                    StoreName = Fennoren.Shopaid.Data4Sql.Setup.GetClientName(Con)
-                End If
+                ' Without a store code there are no store details, and the store cells keep their
+                ' design text.
+                If dtStore IsNot Nothing Then
+                    StoreNode = dtStore.DocumentElement.SelectSingleNode("//StoreDetails/Store")
+                    ' The brand name takes priority. An empty brand falls back to the client name from
+                    ' setup.
+                    If StoreNode.Attributes("StoreBrandName").Value <> "" Then
+                        StoreName = StoreNode.Attributes("StoreBrandName").Value
+                    Else
+                        StoreName = Fennoren.Shopaid.Data4Sql.Setup.GetClientName(Con)
+                    End If
 
-                ' Two address forms are built side by side. sbtoSuppAdd is one part per line for
-                ' CellStoreAdd. sbStoreAddress1 joins the parts with commas for lblStoreAddress.
-                If StoreName <> "" And StoreNode.Attributes("Address1").Value <> "" Then
-                    sbtoSuppAdd.Append(StoreName & "," & vbCrLf)
-                    sbStoreAddress1.Append(StoreName & ",")
-                Else
-                    sbtoSuppAdd.Append(StoreName & vbCrLf)
-                    sbStoreAddress1.Append(StoreName)
-                End If
-                If StoreNode.Attributes("Address1").Value <> "" And StoreNode.Attributes("Address2").Value <> "" Then
-                    sbtoSuppAdd.Append(StoreNode.Attributes("Address1").Value & "," & vbCrLf)
-                    sbStoreAddress1.Append(StoreNode.Attributes("Address1").Value & ",")
-                ElseIf (StoreNode.Attributes("Address1").Value <> "") And (StoreNode.Attributes("Address2").Value = "") Then
-                    sbtoSuppAdd.Append(StoreNode.Attributes("Address1").Value & "," & vbCrLf)
-                    sbStoreAddress1.Append(StoreNode.Attributes("Address1").Value & ",")
-                ElseIf (StoreNode.Attributes("Address1").Value = "") And (StoreNode.Attributes("Address2").Value <> "") Then
-                    sbtoSuppAdd.Append(StoreNode.Attributes("Address1").Value & vbCrLf)
-                    sbStoreAddress1.Append(StoreNode.Attributes("Address1").Value)
-                End If
+                    ' Two address forms are built side by side. sbtoSuppAdd is one part per line for
+                    ' CellStoreAdd. sbStoreAddress1 joins the parts with commas for lblStoreAddress.
+                    If StoreName <> "" And StoreNode.Attributes("Address1").Value <> "" Then
+                        sbtoSuppAdd.Append(StoreName & "," & vbCrLf)
+                        sbStoreAddress1.Append(StoreName & ",")
+                    Else
+                        sbtoSuppAdd.Append(StoreName & vbCrLf)
+                        sbStoreAddress1.Append(StoreName)
+                    End If
+                    If StoreNode.Attributes("Address1").Value <> "" And StoreNode.Attributes("Address2").Value <> "" Then
+                        sbtoSuppAdd.Append(StoreNode.Attributes("Address1").Value & "," & vbCrLf)
+                        sbStoreAddress1.Append(StoreNode.Attributes("Address1").Value & ",")
+                    ElseIf (StoreNode.Attributes("Address1").Value <> "") And (StoreNode.Attributes("Address2").Value = "") Then
+                        sbtoSuppAdd.Append(StoreNode.Attributes("Address1").Value & "," & vbCrLf)
+                        sbStoreAddress1.Append(StoreNode.Attributes("Address1").Value & ",")
+                    ElseIf (StoreNode.Attributes("Address1").Value = "") And (StoreNode.Attributes("Address2").Value <> "") Then
+                        sbtoSuppAdd.Append(StoreNode.Attributes("Address1").Value & vbCrLf)
+                        sbStoreAddress1.Append(StoreNode.Attributes("Address1").Value)
+                    End If
 
-                If StoreNode.Attributes("Address2").Value <> "" And StoreNode.Attributes("Address3").Value <> "" Then
-                    sbtoSuppAdd.Append(StoreNode.Attributes("Address2").Value & "," & vbCrLf)
-                    sbStoreAddress1.Append(StoreNode.Attributes("Address2").Value & ",")
-                ElseIf (StoreNode.Attributes("Address2").Value <> "") And (StoreNode.Attributes("Address3").Value = "") Then
-                    sbtoSuppAdd.Append(StoreNode.Attributes("Address2").Value & "," & vbCrLf)
-                    sbStoreAddress1.Append(StoreNode.Attributes("Address2").Value & ",")
-                ElseIf (StoreNode.Attributes("Address2").Value = "") And (StoreNode.Attributes("Address3").Value <> "") Then
-                    sbtoSuppAdd.Append(StoreNode.Attributes("Address2").Value & vbCrLf)
-                    sbStoreAddress1.Append(StoreNode.Attributes("Address2").Value)
-                End If
+                    If StoreNode.Attributes("Address2").Value <> "" And StoreNode.Attributes("Address3").Value <> "" Then
+                        sbtoSuppAdd.Append(StoreNode.Attributes("Address2").Value & "," & vbCrLf)
+                        sbStoreAddress1.Append(StoreNode.Attributes("Address2").Value & ",")
+                    ElseIf (StoreNode.Attributes("Address2").Value <> "") And (StoreNode.Attributes("Address3").Value = "") Then
+                        sbtoSuppAdd.Append(StoreNode.Attributes("Address2").Value & "," & vbCrLf)
+                        sbStoreAddress1.Append(StoreNode.Attributes("Address2").Value & ",")
+                    ElseIf (StoreNode.Attributes("Address2").Value = "") And (StoreNode.Attributes("Address3").Value <> "") Then
+                        sbtoSuppAdd.Append(StoreNode.Attributes("Address2").Value & vbCrLf)
+                        sbStoreAddress1.Append(StoreNode.Attributes("Address2").Value)
+                    End If
 
-                If StoreNode.Attributes("Address3").Value <> "" Then
-                    sbtoSuppAdd.Append(StoreNode.Attributes("Address3").Value & "," & vbCrLf)
-                    sbStoreAddress1.Append(StoreNode.Attributes("Address3").Value)
-                End If
-                If StoreNode.Attributes("LandLine").Value <> "" Then
-                    sbtoSuppAdd.Append("Phone : " & StoreNode.Attributes("LandLine").Value)
-                End If
+                    If StoreNode.Attributes("Address3").Value <> "" Then
+                        sbtoSuppAdd.Append(StoreNode.Attributes("Address3").Value & "," & vbCrLf)
+                        sbStoreAddress1.Append(StoreNode.Attributes("Address3").Value)
+                    End If
+                    If StoreNode.Attributes("LandLine").Value <> "" Then
+                        sbtoSuppAdd.Append("Phone : " & StoreNode.Attributes("LandLine").Value)
+                    End If
 
-                ' A pincode of "0" counts as no pincode, so the city is printed without the " -
-                ' pincode" suffix.
-                If StoreNode.Attributes("CityName").Value <> "" And (StoreNode.Attributes("Pincode").Value <> "" And StoreNode.Attributes("Pincode").Value <> "0") Then
-                    sbtoSuppAdd.Append(StoreNode.Attributes("CityName").Value & " - " & StoreNode.Attributes("Pincode").Value & vbCrLf)
-                    sbStoreAddress1.Append(StoreNode.Attributes("CityName").Value & " - " & StoreNode.Attributes("Pincode").Value & vbCrLf)
-                ElseIf (StoreNode.Attributes("CityName").Value <> "") And (StoreNode.Attributes("Pincode").Value = "" Or StoreNode.Attributes("Pincode").Value = "0") Then
-                    sbtoSuppAdd.Append(StoreNode.Attributes("CityName").Value & "," & vbCrLf)
-                    sbStoreAddress1.Append(StoreNode.Attributes("CityName").Value & ",")
-                ElseIf (StoreNode.Attributes("CityName").Value = "") And (StoreNode.Attributes("Pincode").Value <> "" And StoreNode.Attributes("Pincode").Value <> "0") Then
-                    sbtoSuppAdd.Append(StoreNode.Attributes("Pincode").Value & "," & vbCrLf)
-                    sbStoreAddress1.Append(StoreNode.Attributes("Pincode").Value & ",")
-                End If
+                    ' A pincode of "0" counts as no pincode, so the city is printed without the " -
+                    ' pincode" suffix.
+                    If StoreNode.Attributes("CityName").Value <> "" And (StoreNode.Attributes("Pincode").Value <> "" And StoreNode.Attributes("Pincode").Value <> "0") Then
+                        sbtoSuppAdd.Append(StoreNode.Attributes("CityName").Value & " - " & StoreNode.Attributes("Pincode").Value & vbCrLf)
+                        sbStoreAddress1.Append(StoreNode.Attributes("CityName").Value & " - " & StoreNode.Attributes("Pincode").Value & vbCrLf)
+                    ElseIf (StoreNode.Attributes("CityName").Value <> "") And (StoreNode.Attributes("Pincode").Value = "" Or StoreNode.Attributes("Pincode").Value = "0") Then
+                        sbtoSuppAdd.Append(StoreNode.Attributes("CityName").Value & "," & vbCrLf)
+                        sbStoreAddress1.Append(StoreNode.Attributes("CityName").Value & ",")
+                    ElseIf (StoreNode.Attributes("CityName").Value = "") And (StoreNode.Attributes("Pincode").Value <> "" And StoreNode.Attributes("Pincode").Value <> "0") Then
+                        sbtoSuppAdd.Append(StoreNode.Attributes("Pincode").Value & "," & vbCrLf)
+                        sbStoreAddress1.Append(StoreNode.Attributes("Pincode").Value & ",")
+                    End If
 
-                ' Landline wins over mobile, so only one "Phone No" line is printed.
-                If StoreNode.Attributes("LandLine").Value <> "" Then
-                    sbtoSuppAdd.Append("Phone No : " & StoreNode.Attributes("LandLine").Value & vbCrLf)
-                    sbStoreAddress1.Append("Phone No : " & StoreNode.Attributes("LandLine").Value)
-                ElseIf StoreNode.Attributes("Mobile").Value <> "" Then
-                    sbtoSuppAdd.Append("Phone No : " & StoreNode.Attributes("Mobile").Value & vbCrLf)
-                    sbStoreAddress1.Append("Phone No : " & StoreNode.Attributes("Mobile").Value)
-                End If
+                    ' Landline wins over mobile, so only one "Phone No" line is printed.
+                    If StoreNode.Attributes("LandLine").Value <> "" Then
+                        sbtoSuppAdd.Append("Phone No : " & StoreNode.Attributes("LandLine").Value & vbCrLf)
+                        sbStoreAddress1.Append("Phone No : " & StoreNode.Attributes("LandLine").Value)
+                    ElseIf StoreNode.Attributes("Mobile").Value <> "" Then
+                        sbtoSuppAdd.Append("Phone No : " & StoreNode.Attributes("Mobile").Value & vbCrLf)
+                        sbStoreAddress1.Append("Phone No : " & StoreNode.Attributes("Mobile").Value)
+                    End If
 
-                Xtrareport.lblStoreAddress.Text = sbStoreAddress1.ToString()
-                Xtrareport.CellStoreAdd.Text = sbtoSuppAdd.ToString()
+                    Xtrareport.lblStoreAddress.Text = sbStoreAddress1.ToString()
+                    Xtrareport.CellStoreAdd.Text = sbtoSuppAdd.ToString()
 
-                If StoreNode.Attributes("TINNumber").Value <> "" Then
-                    Xtrareport.CellstoreVatAndLST.Text = StoreNode.Attributes("TINNumber").Value
-                End If
-                If StoreNode.Attributes("CSTNumber").Value <> "" Then
-                    Xtrareport.CellStoreCST.Text = StoreNode.Attributes("CSTNumber").Value
+                    If StoreNode.Attributes("TINNumber").Value <> "" Then
+                        Xtrareport.CellstoreVatAndLST.Text = StoreNode.Attributes("TINNumber").Value
+                    End If
+                    If StoreNode.Attributes("CSTNumber").Value <> "" Then
+                        Xtrareport.CellStoreCST.Text = StoreNode.Attributes("CSTNumber").Value
+                    End If
                 End If
 
                 ' The optional header columns are checked with Columns.Contains. When a column is
@@ -266,66 +270,70 @@ Public Class BrareNor : Implements IPOPrint
                 Dim susltdTin As XmlNode
                 Dim strLTextStoreNmae As String
 
-                POValidityDays = dtSupplier.DocumentElement.SelectSingleNode("//SupplierDetails/Supplier")
+                ' Without a supplier code there are no supplier details, and the supplier cells keep
+                ' their design text.
+                If dtSupplier IsNot Nothing Then
+                    POValidityDays = dtSupplier.DocumentElement.SelectSingleNode("//SupplierDetails/Supplier")
 
-                If POValidityDays.Attributes("SupplierName").Value <> "" Or POValidityDays.Attributes("SupplierName").Value IsNot Nothing Then
-                    suppliername9 = POValidityDays.Attributes("SupplierName").Value
-                End If
-                Xtrareport.CellSupplierID.Text = POValidityDays.Attributes("SupplierCode").Value
+                    If POValidityDays.Attributes("SupplierName").Value <> "" Or POValidityDays.Attributes("SupplierName").Value IsNot Nothing Then
+                        suppliername9 = POValidityDays.Attributes("SupplierName").Value
+                    End If
+                    Xtrareport.CellSupplierID.Text = POValidityDays.Attributes("SupplierCode").Value
 
-                If POValidityDays.Attributes("SupplierName").Value <> "" Then
-                    sbStoreAddress.Append(POValidityDays.Attributes("SupplierName").Value & ", " & vbCrLf)
-                End If
-                If POValidityDays.Attributes("SPAddress1").Value <> "" And POValidityDays.Attributes("SPAddress2").Value <> "" Then
-                    sbStoreAddress.Append(POValidityDays.Attributes("SPAddress1").Value & "," & vbCrLf)
-                    sbStoreAddress.Append(POValidityDays.Attributes("SPAddress2").Value & "," & vbCrLf)
-                ElseIf (POValidityDays.Attributes("SPAddress1").Value <> "") And (POValidityDays.Attributes("SPAddress2").Value = "") Then
-                    sbStoreAddress.Append(POValidityDays.Attributes("SPAddress1").Value & "," & vbCrLf)
-                ElseIf (POValidityDays.Attributes("SPAddress1").Value = "") And (POValidityDays.Attributes("SPAddress2").Value <> "") Then
-                    sbStoreAddress.Append(POValidityDays.Attributes("SPAddress2").Value & "," & vbCrLf)
-                End If
+                    If POValidityDays.Attributes("SupplierName").Value <> "" Then
+                        sbStoreAddress.Append(POValidityDays.Attributes("SupplierName").Value & ", " & vbCrLf)
+                    End If
+                    If POValidityDays.Attributes("SPAddress1").Value <> "" And POValidityDays.Attributes("SPAddress2").Value <> "" Then
+                        sbStoreAddress.Append(POValidityDays.Attributes("SPAddress1").Value & "," & vbCrLf)
+                        sbStoreAddress.Append(POValidityDays.Attributes("SPAddress2").Value & "," & vbCrLf)
+                    ElseIf (POValidityDays.Attributes("SPAddress1").Value <> "") And (POValidityDays.Attributes("SPAddress2").Value = "") Then
+                        sbStoreAddress.Append(POValidityDays.Attributes("SPAddress1").Value & "," & vbCrLf)
+                    ElseIf (POValidityDays.Attributes("SPAddress1").Value = "") And (POValidityDays.Attributes("SPAddress2").Value <> "") Then
+                        sbStoreAddress.Append(POValidityDays.Attributes("SPAddress2").Value & "," & vbCrLf)
+                    End If
 
-                If POValidityDays.Attributes("SPAddress3").Value <> "" Then
-                    sbStoreAddress.Append(POValidityDays.Attributes("SPAddress3").Value & "," & vbCrLf)
-                End If
-                If POValidityDays.Attributes("SPLandLine").Value <> "" Then
-                    sbStoreAddress.Append(POValidityDays.Attributes("SPLandLine").Value)
-                End If
+                    If POValidityDays.Attributes("SPAddress3").Value <> "" Then
+                        sbStoreAddress.Append(POValidityDays.Attributes("SPAddress3").Value & "," & vbCrLf)
+                    End If
+                    If POValidityDays.Attributes("SPLandLine").Value <> "" Then
+                        sbStoreAddress.Append(POValidityDays.Attributes("SPLandLine").Value)
+                    End If
 
-                ' Unlike the store block, the supplier pincode is not checked for "0".
-                If POValidityDays.Attributes("SPCityName").Value <> "" And POValidityDays.Attributes("SPPinCode").Value <> "" Then
-                    sbStoreAddress.Append(POValidityDays.Attributes("SPCityName").Value & "- " & POValidityDays.Attributes("SPPinCode").Value & vbCrLf)
-                ElseIf (POValidityDays.Attributes("SPCityName").Value <> "") And (POValidityDays.Attributes("SPPinCode").Value = "") Then
-                    sbStoreAddress.Append(POValidityDays.Attributes("SPCityName").Value & "," & vbCrLf)
-                ElseIf (POValidityDays.Attributes("SPCityName").Value = "") And (POValidityDays.Attributes("SPPinCode").Value <> "") Then
-                    sbStoreAddress.Append(POValidityDays.Attributes("SPPinCode").Value & "," & vbCrLf)
+                    ' Unlike the store block, the supplier pincode is not checked for "0".
+                    If POValidityDays.Attributes("SPCityName").Value <> "" And POValidityDays.Attributes("SPPinCode").Value <> "" Then
+                        sbStoreAddress.Append(POValidityDays.Attributes("SPCityName").Value & "- " & POValidityDays.Attributes("SPPinCode").Value & vbCrLf)
+                    ElseIf (POValidityDays.Attributes("SPCityName").Value <> "") And (POValidityDays.Attributes("SPPinCode").Value = "") Then
+                        sbStoreAddress.Append(POValidityDays.Attributes("SPCityName").Value & "," & vbCrLf)
+                    ElseIf (POValidityDays.Attributes("SPCityName").Value = "") And (POValidityDays.Attributes("SPPinCode").Value <> "") Then
+                        sbStoreAddress.Append(POValidityDays.Attributes("SPPinCode").Value & "," & vbCrLf)
+                    End If
+
+                    If POValidityDays.Attributes("SPLandLine").Value <> "" Then
+                        sbStoreAddress.Append(" Phone No : " & POValidityDays.Attributes("SPLandLine").Value & vbCrLf)
+                    ElseIf POValidityDays.Attributes("SPMobile").Value <> "" Then
+                        sbStoreAddress.Append(" Phone No : " & POValidityDays.Attributes("SPMobile").Value & vbCrLf)
+                    End If
+
+                    ' The validity date is the PO date plus POValidityDays from the supplier, printed
+                    ' as dd/MM/yyyy. For example, 15 validity days move the date 15 days past the PO
+                    ' date. A value of 0 leaves CellPOValid unset here.
+                    If POValidityDays.Attributes("POValidityDays").Value <> 0 Then
+                        Podate7 = Web.Help.Helper.DateFormat(CStr(DsPO.Tables(0).Rows(0)("PODate")))
+                        POValidityDate = Podate7.AddDays(POValidityDays.Attributes("POValidityDays").Value)
+                        Xtrareport.CellPOValid.Text = Format(CDate(POValidityDate), "dd/MM/yyyy")
+
+                    End If
+
+
+                    If POValidityDays.Attributes("TDCSTNumber").Value <> "" Then
+                        Xtrareport.CellsuppCST.Text = POValidityDays.Attributes("TDCSTNumber").Value
+                    End If
+                    If POValidityDays.Attributes("TDTINNumber").Value <> "" Then
+                        Xtrareport.CellSupplVATANDLST.Text = POValidityDays.Attributes("TDTINNumber").Value
+                    End If
+
+                    Xtrareport.XrCellToSuppAddress.Text = sbStoreAddress.ToString()
                 End If
-
-                If POValidityDays.Attributes("SPLandLine").Value <> "" Then
-                    sbStoreAddress.Append(" Phone No : " & POValidityDays.Attributes("SPLandLine").Value & vbCrLf)
-                ElseIf POValidityDays.Attributes("SPMobile").Value <> "" Then
-                    sbStoreAddress.Append(" Phone No : " & POValidityDays.Attributes("SPMobile").Value & vbCrLf)
-                End If
-
-                ' The validity date is the PO date plus POValidityDays from the supplier, printed
-                ' as dd/MM/yyyy. For example, 15 validity days move the date 15 days past the PO
-                ' date. A value of 0 leaves CellPOValid unset here.
-                If POValidityDays.Attributes("POValidityDays").Value <> 0 Then
-                    Podate7 = Web.Help.Helper.DateFormat(CStr(DsPO.Tables(0).Rows(0)("PODate")))
-                    POValidityDate = Podate7.AddDays(POValidityDays.Attributes("POValidityDays").Value)
-                    Xtrareport.CellPOValid.Text = Format(CDate(POValidityDate), "dd/MM/yyyy")
-
-                End If
-
-
-                If POValidityDays.Attributes("TDCSTNumber").Value <> "" Then
-                    Xtrareport.CellsuppCST.Text = POValidityDays.Attributes("TDCSTNumber").Value
-                End If
-                If POValidityDays.Attributes("TDTINNumber").Value <> "" Then
-                    Xtrareport.CellSupplVATANDLST.Text = POValidityDays.Attributes("TDTINNumber").Value
-                End If
-
-                Xtrareport.XrCellToSuppAddress.Text = sbStoreAddress.ToString()
 
                 Dim fileExists As Boolean
                 Dim imgPath As String
@@ -436,6 +444,7 @@ Public Class BrareNor : Implements IPOPrint
 
                     file = System.IO.File.OpenText(imgPath)
                     Xtrareport.XrLabelText.Text = file.ReadToEnd()
+                    file.Close()
                 End If
 
                 Value = ""

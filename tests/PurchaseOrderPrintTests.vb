@@ -58,6 +58,12 @@ Public Class PurchaseOrderPrintTests
         Assert.DoesNotContain("98400", output)
         Assert.DoesNotContain("CellstoreVatAndLST:", output)
         Assert.Contains("CellStoreCST: CST1" & NewLine, output)
+
+        ' Store code 0: no store details, so the store cells keep their design text.
+        AddOrder(0, 5010, "T201")
+        output = Print(0, 5010)
+        Assert.Contains("CellPONumber: TS5010" & NewLine, output)
+        Assert.DoesNotContain("CellStoreAdd:", output)
     End Sub
 
     <Fact>
@@ -90,6 +96,12 @@ Public Class PurchaseOrderPrintTests
         Assert.Contains("CellPaymentTerms: 7 (Credit Days)" & NewLine, output)
         Assert.Contains("CellDeliveryDate: 27/11/2026" & NewLine & "CellDeliveryDay: ( Friday )" & NewLine, output)
         Assert.Contains("CellPOValid: 07/12/2026" & NewLine, output)
+
+        ' No supplier code: no supplier details, so the supplier cells keep their design text.
+        AddOrder(201, 5024, "")
+        output = Print(201, 5024)
+        Assert.Contains("CellPONumber: TS5024" & NewLine, output)
+        Assert.DoesNotContain("XrCellToSuppAddress:", output)
     End Sub
 
     <Fact>
