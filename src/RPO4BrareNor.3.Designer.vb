@@ -1,4 +1,0 @@
-Partial Class RPO4BrareNor
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public Class RPO4BrareNor
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class RPrint4BrareNor
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
