@@ -62,37 +62,24 @@ Public Class BrareNor : Implements IPOPrint
     ''' connection is closed in Finally on every path.
     ''' </summary>
     Public Function CreatePrint() As Object Implements Interfaces.IPOPrint.CreatePrint
-        Dim Value As String = ""
-        Dim QtyStr As String = ""
-        Dim TotalvatStr As String = ""
-        Dim dsStore As DataSet
-        Dim dsSupplier As DataSet
         Dim Stringmsg As String
         Dim SupplierName As String
         Dim StoreName As String
         Dim dtStore As XmlDocument
         Dim StoreXml As String
 
-        Dim Total As Double = 0.0
         Dim dtSupplier As XmlDocument
         Dim SupplierXml As String
-        Dim CopyXml As String
         Dim ItemXml As String
         Dim sbtoSuppAdd As New StringBuilder
         Dim sbStoreAddress As New StringBuilder
         Dim sbStoreAddress1 As New StringBuilder
         Dim supplierCode As String
         Dim Xtrareport As RPO4BrareNor
-        Dim suppliername9 As String
-        Dim dtPoNumber As String
 
         Dim dsItem As DataSet
         Dim Drds2 As StringReader
-        Dim str() As String
         Dim S1 As Store
-        Dim DateOut As String
-        Dim POExpirtDate As String
-        Dim Itemsvat10 As String
         Dim StoreNode As XmlNode
         Dim ItemsPrecision As String
         Dim CostPrecision As String
@@ -108,7 +95,6 @@ Public Class BrareNor : Implements IPOPrint
             Dim data As Hashtable
             Xtrareport = New RPO4BrareNor()
             data = New Hashtable
-            Dim PODate As String = Format(Print_TransactionDate, "yyyy-MM-dd")
             ' These keys are the parameters both print helpers read to find the order.
             data.Add("PODate", Print_TransactionDate)
             data.Add("PONumber", Print_TransactionNumber)
@@ -117,11 +103,11 @@ Public Class BrareNor : Implements IPOPrint
             data.Add("POSeries", Print_TransactionSeries)
             ' The printed PO number is the series followed by the number. For example, series "PO"
             ' with number 125 gives "PO125".
-            Dim dtPO As String = Print_TransactionSeries & Print_TransactionNumber
+            Dim dtPoNumber As String = Print_TransactionSeries & Print_TransactionNumber
             ' The shared Precision is passed to both helpers. Because it is Shared, one value
             ' applies to every instance of this class.
             StringMsg = Fennoren.Web.Util4POPrint.POPrintHelper.GetPOCopyHeader4Print(Con, data, Precision)
-            CopyXml = Fennoren.Web.Util4POPrint.POPrintHelper.GetPOCopyDetail4Print(Con, data, Precision)
+            ItemXml = Fennoren.Web.Util4POPrint.POPrintHelper.GetPOCopyDetail4Print(Con, data, Precision)
             ' The setting values are turned into format strings for Format calls.
             StrPrecision4Qty = Fennoren.Web.Help.Helper.GetPrecision4FormatFnc(Helper.GetWebSettingsOptionValue("Precision4Quantity", Print_StoreCode, Con, Nothing))
             ItemsPrecision = Fennoren.Web.Help.Helper.GetPrecision4FormatFnc(Helper.GetWebSettingsOptionValue("Precision4Cost", Me.Print_StoreCode, Con, Nothing))
@@ -137,7 +123,7 @@ Public Class BrareNor : Implements IPOPrint
                 Dim DsPO As DataSet = New DataSet()
                 DsPO.ReadXml(Drds1)
 
-                Drds2 = New StringReader(CopyXml)
+                Drds2 = New StringReader(ItemXml)
                 dsItem = New DataSet()
                 dsItem.ReadXml(Drds2)
                 ' The first item table is renamed because the detail band's DataMember and every
@@ -266,9 +252,6 @@ Public Class BrareNor : Implements IPOPrint
                 Dim POValidityDate As String
 
                 Dim Podate7 As Date
-                Dim suplTDCST As XmlNode
-                Dim susltdTin As XmlNode
-                Dim strLTextStoreNmae As String
 
                 ' Without a supplier code there are no supplier details, and the supplier cells keep
                 ' their design text.
@@ -276,7 +259,7 @@ Public Class BrareNor : Implements IPOPrint
                     POValidityDays = dtSupplier.DocumentElement.SelectSingleNode("//SupplierDetails/Supplier")
 
                     If POValidityDays.Attributes("SupplierName").Value <> "" Or POValidityDays.Attributes("SupplierName").Value IsNot Nothing Then
-                        suppliername9 = POValidityDays.Attributes("SupplierName").Value
+                        SupplierName = POValidityDays.Attributes("SupplierName").Value
                     End If
                     Xtrareport.CellSupplierID.Text = POValidityDays.Attributes("SupplierCode").Value
 
@@ -335,7 +318,6 @@ Public Class BrareNor : Implements IPOPrint
                     Xtrareport.XrCellToSuppAddress.Text = sbStoreAddress.ToString()
                 End If
 
-                Dim fileExists As Boolean
                 Dim imgPath As String
 
                 ' The logo is optional. A missing file leaves the picture box empty.
@@ -365,17 +347,7 @@ Public Class BrareNor : Implements IPOPrint
                     End If
                 End If
 
-                Dim Itemcnt As Integer = dsItem.Tables(0).Rows.Count
-
-                ' This gives the number of items left over after full blocks of 28. For example,
-                ' 60 items give 4.
-                Dim Pagecnt As Integer = Itemcnt Mod 28
-                Dim DateStr() As String = PODate.Split("-")
-
-                ' The yyyy-MM-dd parts are reordered: index 2 is the day, 1 the month and 0 the
-                ' year, which yields dd/MM/yyyy.
-                Dim CurDate As String = DateStr(2) & "/" & DateStr(1) & "/" & DateStr(0)
-                Xtrareport.CellPONumber.Text = dtPO
+                Xtrareport.CellPONumber.Text = dtPoNumber
 
                 If DsPO.Tables(0).Columns.Contains("PoDateNew") Then
                     Xtrareport.CellPoDate.Text = CStr(DsPO.Tables(0).Rows(0)("PoDateNew"))
@@ -427,7 +399,7 @@ Public Class BrareNor : Implements IPOPrint
                 Xtrareport.XrTotAmount.Text = Format(Val(DsPO.Tables(0).Rows(0)("SubTotal")), CostPrecision)
 
                 Xtrareport.CellRemarks.Text = CStr(DsPO.Tables(0).Rows(0)("Remarks"))
-                Xtrareport.CelllPONumberAnddate.Text = dtPO
+                Xtrareport.CelllPONumberAnddate.Text = dtPoNumber
                 If DsPO.Tables(0).Columns.Contains("PoDateNew") Then
                     Xtrareport.CellpoDateNew.Text = CStr(DsPO.Tables(0).Rows(0)("PoDateNew"))
                 End If
@@ -446,8 +418,6 @@ Public Class BrareNor : Implements IPOPrint
                     Xtrareport.XrLabelText.Text = file.ReadToEnd()
                     file.Close()
                 End If
-
-                Value = ""
 
                 Result = Xtrareport
 
