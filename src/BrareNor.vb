@@ -62,7 +62,7 @@ Public Class BrareNor : Implements IPOPrint
     ''' connection is closed in Finally on every path.
     ''' </summary>
     Public Function CreatePrint() As Object Implements Interfaces.IPOPrint.CreatePrint
-        Dim Stringmsg As String
+        Dim HeaderXml As String
         Dim SupplierName As String
         Dim StoreName As String
         Dim dtStore As XmlDocument
@@ -71,15 +71,15 @@ Public Class BrareNor : Implements IPOPrint
         Dim dtSupplier As XmlDocument
         Dim SupplierXml As String
         Dim ItemXml As String
-        Dim sbtoSuppAdd As New StringBuilder
         Dim sbStoreAddress As New StringBuilder
-        Dim sbStoreAddress1 As New StringBuilder
+        Dim sbSupplierAddress As New StringBuilder
+        Dim sbStoreAddressLabel As New StringBuilder
         Dim supplierCode As String
         Dim Xtrareport As RPO4BrareNor
 
         Dim dsItem As DataSet
-        Dim Drds2 As StringReader
-        Dim S1 As Store
+        Dim ItemReader As StringReader
+        Dim CurrentStore As Store
         Dim StoreNode As XmlNode
         Dim ItemsPrecision As String
         Dim CostPrecision As String
@@ -106,26 +106,26 @@ Public Class BrareNor : Implements IPOPrint
             Dim dtPoNumber As String = Print_TransactionSeries & Print_TransactionNumber
             ' The shared Precision is passed to both helpers. Because it is Shared, one value
             ' applies to every instance of this class.
-            StringMsg = Fennoren.Web.Util4POPrint.POPrintHelper.GetPOCopyHeader4Print(Con, data, Precision)
+            HeaderXml = Fennoren.Web.Util4POPrint.POPrintHelper.GetPOCopyHeader4Print(Con, data, Precision)
             ItemXml = Fennoren.Web.Util4POPrint.POPrintHelper.GetPOCopyDetail4Print(Con, data, Precision)
             ' The setting values are turned into format strings for Format calls.
             StrPrecision4Qty = Fennoren.Web.Help.Helper.GetPrecision4FormatFnc(Helper.GetWebSettingsOptionValue("Precision4Quantity", Print_StoreCode, Con, Nothing))
             ItemsPrecision = Fennoren.Web.Help.Helper.GetPrecision4FormatFnc(Helper.GetWebSettingsOptionValue("Precision4Cost", Me.Print_StoreCode, Con, Nothing))
-            S1 = New Store("StoreCode=" & Print_StoreCode, Con)
-            CostPrecision = Fennoren.Web.Help.Helper.GetPrecision4FormatFnc(S1.Precision)
+            CurrentStore = New Store("StoreCode=" & Print_StoreCode, Con)
+            CostPrecision = Fennoren.Web.Help.Helper.GetPrecision4FormatFnc(CurrentStore.Precision)
             ' The header helper signals an unknown order with the exact text "No Record Found".
             ' Any other text is parsed as XML, so the comparison must match the helper's wording
             ' character for character.
-            If StringMsg <> "No Record Found" Then
-                Dim Drds1 As StringReader = New StringReader(StringMsg)
+            If HeaderXml <> "No Record Found" Then
+                Dim POReader As StringReader = New StringReader(HeaderXml)
 
 
                 Dim DsPO As DataSet = New DataSet()
-                DsPO.ReadXml(Drds1)
+                DsPO.ReadXml(POReader)
 
-                Drds2 = New StringReader(ItemXml)
+                ItemReader = New StringReader(ItemXml)
                 dsItem = New DataSet()
-                dsItem.ReadXml(Drds2)
+                dsItem.ReadXml(ItemReader)
                 ' The first item table is renamed because the detail band's DataMember and every
                 ' binding below address their columns as "Products.<column>".
                 dsItem.Tables(0).TableName = "Products"
@@ -138,7 +138,7 @@ Public Class BrareNor : Implements IPOPrint
                         dtStore = New XmlDocument()
                         dtStore.LoadXml(StoreXml)
                     Else
-                        Throw New ApplicationException(StringMsg & " " & "-" & " " & "ssp_GetStoreDetails4PrintOut")
+                        Throw New ApplicationException(HeaderXml & " " & "-" & " " & "ssp_GetStoreDetails4PrintOut")
                     End If
                 End If
                 ' Without a store code there are no store details, and the store cells keep their
@@ -153,69 +153,69 @@ Public Class BrareNor : Implements IPOPrint
                         StoreName = Fennoren.Shopaid.Data4Sql.Setup.GetClientName(Con)
                     End If
 
-                    ' Two address forms are built side by side. sbtoSuppAdd is one part per line for
-                    ' CellStoreAdd. sbStoreAddress1 joins the parts with commas for lblStoreAddress.
+                    ' Two address forms are built side by side. sbStoreAddress is one part per line for
+                    ' CellStoreAdd. sbStoreAddressLabel joins the parts with commas for lblStoreAddress.
                     If StoreName <> "" And StoreNode.Attributes("Address1").Value <> "" Then
-                        sbtoSuppAdd.Append(StoreName & "," & vbCrLf)
-                        sbStoreAddress1.Append(StoreName & ",")
+                        sbStoreAddress.Append(StoreName & "," & vbCrLf)
+                        sbStoreAddressLabel.Append(StoreName & ",")
                     Else
-                        sbtoSuppAdd.Append(StoreName & vbCrLf)
-                        sbStoreAddress1.Append(StoreName)
+                        sbStoreAddress.Append(StoreName & vbCrLf)
+                        sbStoreAddressLabel.Append(StoreName)
                     End If
                     If StoreNode.Attributes("Address1").Value <> "" And StoreNode.Attributes("Address2").Value <> "" Then
-                        sbtoSuppAdd.Append(StoreNode.Attributes("Address1").Value & "," & vbCrLf)
-                        sbStoreAddress1.Append(StoreNode.Attributes("Address1").Value & ",")
+                        sbStoreAddress.Append(StoreNode.Attributes("Address1").Value & "," & vbCrLf)
+                        sbStoreAddressLabel.Append(StoreNode.Attributes("Address1").Value & ",")
                     ElseIf (StoreNode.Attributes("Address1").Value <> "") And (StoreNode.Attributes("Address2").Value = "") Then
-                        sbtoSuppAdd.Append(StoreNode.Attributes("Address1").Value & "," & vbCrLf)
-                        sbStoreAddress1.Append(StoreNode.Attributes("Address1").Value & ",")
+                        sbStoreAddress.Append(StoreNode.Attributes("Address1").Value & "," & vbCrLf)
+                        sbStoreAddressLabel.Append(StoreNode.Attributes("Address1").Value & ",")
                     ElseIf (StoreNode.Attributes("Address1").Value = "") And (StoreNode.Attributes("Address2").Value <> "") Then
-                        sbtoSuppAdd.Append(StoreNode.Attributes("Address1").Value & vbCrLf)
-                        sbStoreAddress1.Append(StoreNode.Attributes("Address1").Value)
+                        sbStoreAddress.Append(StoreNode.Attributes("Address1").Value & vbCrLf)
+                        sbStoreAddressLabel.Append(StoreNode.Attributes("Address1").Value)
                     End If
 
                     If StoreNode.Attributes("Address2").Value <> "" And StoreNode.Attributes("Address3").Value <> "" Then
-                        sbtoSuppAdd.Append(StoreNode.Attributes("Address2").Value & "," & vbCrLf)
-                        sbStoreAddress1.Append(StoreNode.Attributes("Address2").Value & ",")
+                        sbStoreAddress.Append(StoreNode.Attributes("Address2").Value & "," & vbCrLf)
+                        sbStoreAddressLabel.Append(StoreNode.Attributes("Address2").Value & ",")
                     ElseIf (StoreNode.Attributes("Address2").Value <> "") And (StoreNode.Attributes("Address3").Value = "") Then
-                        sbtoSuppAdd.Append(StoreNode.Attributes("Address2").Value & "," & vbCrLf)
-                        sbStoreAddress1.Append(StoreNode.Attributes("Address2").Value & ",")
+                        sbStoreAddress.Append(StoreNode.Attributes("Address2").Value & "," & vbCrLf)
+                        sbStoreAddressLabel.Append(StoreNode.Attributes("Address2").Value & ",")
                     ElseIf (StoreNode.Attributes("Address2").Value = "") And (StoreNode.Attributes("Address3").Value <> "") Then
-                        sbtoSuppAdd.Append(StoreNode.Attributes("Address2").Value & vbCrLf)
-                        sbStoreAddress1.Append(StoreNode.Attributes("Address2").Value)
+                        sbStoreAddress.Append(StoreNode.Attributes("Address2").Value & vbCrLf)
+                        sbStoreAddressLabel.Append(StoreNode.Attributes("Address2").Value)
                     End If
 
                     If StoreNode.Attributes("Address3").Value <> "" Then
-                        sbtoSuppAdd.Append(StoreNode.Attributes("Address3").Value & "," & vbCrLf)
-                        sbStoreAddress1.Append(StoreNode.Attributes("Address3").Value)
+                        sbStoreAddress.Append(StoreNode.Attributes("Address3").Value & "," & vbCrLf)
+                        sbStoreAddressLabel.Append(StoreNode.Attributes("Address3").Value)
                     End If
                     If StoreNode.Attributes("LandLine").Value <> "" Then
-                        sbtoSuppAdd.Append("Phone : " & StoreNode.Attributes("LandLine").Value)
+                        sbStoreAddress.Append("Phone : " & StoreNode.Attributes("LandLine").Value)
                     End If
 
                     ' A pincode of "0" counts as no pincode, so the city is printed without the " -
                     ' pincode" suffix.
                     If StoreNode.Attributes("CityName").Value <> "" And (StoreNode.Attributes("Pincode").Value <> "" And StoreNode.Attributes("Pincode").Value <> "0") Then
-                        sbtoSuppAdd.Append(StoreNode.Attributes("CityName").Value & " - " & StoreNode.Attributes("Pincode").Value & vbCrLf)
-                        sbStoreAddress1.Append(StoreNode.Attributes("CityName").Value & " - " & StoreNode.Attributes("Pincode").Value & vbCrLf)
+                        sbStoreAddress.Append(StoreNode.Attributes("CityName").Value & " - " & StoreNode.Attributes("Pincode").Value & vbCrLf)
+                        sbStoreAddressLabel.Append(StoreNode.Attributes("CityName").Value & " - " & StoreNode.Attributes("Pincode").Value & vbCrLf)
                     ElseIf (StoreNode.Attributes("CityName").Value <> "") And (StoreNode.Attributes("Pincode").Value = "" Or StoreNode.Attributes("Pincode").Value = "0") Then
-                        sbtoSuppAdd.Append(StoreNode.Attributes("CityName").Value & "," & vbCrLf)
-                        sbStoreAddress1.Append(StoreNode.Attributes("CityName").Value & ",")
+                        sbStoreAddress.Append(StoreNode.Attributes("CityName").Value & "," & vbCrLf)
+                        sbStoreAddressLabel.Append(StoreNode.Attributes("CityName").Value & ",")
                     ElseIf (StoreNode.Attributes("CityName").Value = "") And (StoreNode.Attributes("Pincode").Value <> "" And StoreNode.Attributes("Pincode").Value <> "0") Then
-                        sbtoSuppAdd.Append(StoreNode.Attributes("Pincode").Value & "," & vbCrLf)
-                        sbStoreAddress1.Append(StoreNode.Attributes("Pincode").Value & ",")
+                        sbStoreAddress.Append(StoreNode.Attributes("Pincode").Value & "," & vbCrLf)
+                        sbStoreAddressLabel.Append(StoreNode.Attributes("Pincode").Value & ",")
                     End If
 
                     ' Landline wins over mobile, so only one "Phone No" line is printed.
                     If StoreNode.Attributes("LandLine").Value <> "" Then
-                        sbtoSuppAdd.Append("Phone No : " & StoreNode.Attributes("LandLine").Value & vbCrLf)
-                        sbStoreAddress1.Append("Phone No : " & StoreNode.Attributes("LandLine").Value)
+                        sbStoreAddress.Append("Phone No : " & StoreNode.Attributes("LandLine").Value & vbCrLf)
+                        sbStoreAddressLabel.Append("Phone No : " & StoreNode.Attributes("LandLine").Value)
                     ElseIf StoreNode.Attributes("Mobile").Value <> "" Then
-                        sbtoSuppAdd.Append("Phone No : " & StoreNode.Attributes("Mobile").Value & vbCrLf)
-                        sbStoreAddress1.Append("Phone No : " & StoreNode.Attributes("Mobile").Value)
+                        sbStoreAddress.Append("Phone No : " & StoreNode.Attributes("Mobile").Value & vbCrLf)
+                        sbStoreAddressLabel.Append("Phone No : " & StoreNode.Attributes("Mobile").Value)
                     End If
 
-                    Xtrareport.lblStoreAddress.Text = sbStoreAddress1.ToString()
-                    Xtrareport.CellStoreAdd.Text = sbtoSuppAdd.ToString()
+                    Xtrareport.lblStoreAddress.Text = sbStoreAddressLabel.ToString()
+                    Xtrareport.CellStoreAdd.Text = sbStoreAddress.ToString()
 
                     If StoreNode.Attributes("TINNumber").Value <> "" Then
                         Xtrareport.CellstoreVatAndLST.Text = StoreNode.Attributes("TINNumber").Value
@@ -243,79 +243,79 @@ Public Class BrareNor : Implements IPOPrint
                         dtSupplier = New XmlDocument()
                         dtSupplier.LoadXml(SupplierXml)
                     Else
-                        Throw New ApplicationException(StringMsg & " " & "-" & " " & "ssp_GetSupplierDetails4PrintOut")
+                        Throw New ApplicationException(HeaderXml & " " & "-" & " " & "ssp_GetSupplierDetails4PrintOut")
                     End If
 
                 End If
 
-                Dim POValidityDays As XmlNode
+                Dim SupplierNode As XmlNode
                 Dim POValidityDate As String
 
-                Dim Podate7 As Date
+                Dim OrderDate As Date
 
                 ' Without a supplier code there are no supplier details, and the supplier cells keep
                 ' their design text.
                 If dtSupplier IsNot Nothing Then
-                    POValidityDays = dtSupplier.DocumentElement.SelectSingleNode("//SupplierDetails/Supplier")
+                    SupplierNode = dtSupplier.DocumentElement.SelectSingleNode("//SupplierDetails/Supplier")
 
-                    If POValidityDays.Attributes("SupplierName").Value <> "" Or POValidityDays.Attributes("SupplierName").Value IsNot Nothing Then
-                        SupplierName = POValidityDays.Attributes("SupplierName").Value
+                    If SupplierNode.Attributes("SupplierName").Value <> "" Or SupplierNode.Attributes("SupplierName").Value IsNot Nothing Then
+                        SupplierName = SupplierNode.Attributes("SupplierName").Value
                     End If
-                    Xtrareport.CellSupplierID.Text = POValidityDays.Attributes("SupplierCode").Value
+                    Xtrareport.CellSupplierID.Text = SupplierNode.Attributes("SupplierCode").Value
 
-                    If POValidityDays.Attributes("SupplierName").Value <> "" Then
-                        sbStoreAddress.Append(POValidityDays.Attributes("SupplierName").Value & ", " & vbCrLf)
+                    If SupplierNode.Attributes("SupplierName").Value <> "" Then
+                        sbSupplierAddress.Append(SupplierNode.Attributes("SupplierName").Value & ", " & vbCrLf)
                     End If
-                    If POValidityDays.Attributes("SPAddress1").Value <> "" And POValidityDays.Attributes("SPAddress2").Value <> "" Then
-                        sbStoreAddress.Append(POValidityDays.Attributes("SPAddress1").Value & "," & vbCrLf)
-                        sbStoreAddress.Append(POValidityDays.Attributes("SPAddress2").Value & "," & vbCrLf)
-                    ElseIf (POValidityDays.Attributes("SPAddress1").Value <> "") And (POValidityDays.Attributes("SPAddress2").Value = "") Then
-                        sbStoreAddress.Append(POValidityDays.Attributes("SPAddress1").Value & "," & vbCrLf)
-                    ElseIf (POValidityDays.Attributes("SPAddress1").Value = "") And (POValidityDays.Attributes("SPAddress2").Value <> "") Then
-                        sbStoreAddress.Append(POValidityDays.Attributes("SPAddress2").Value & "," & vbCrLf)
+                    If SupplierNode.Attributes("SPAddress1").Value <> "" And SupplierNode.Attributes("SPAddress2").Value <> "" Then
+                        sbSupplierAddress.Append(SupplierNode.Attributes("SPAddress1").Value & "," & vbCrLf)
+                        sbSupplierAddress.Append(SupplierNode.Attributes("SPAddress2").Value & "," & vbCrLf)
+                    ElseIf (SupplierNode.Attributes("SPAddress1").Value <> "") And (SupplierNode.Attributes("SPAddress2").Value = "") Then
+                        sbSupplierAddress.Append(SupplierNode.Attributes("SPAddress1").Value & "," & vbCrLf)
+                    ElseIf (SupplierNode.Attributes("SPAddress1").Value = "") And (SupplierNode.Attributes("SPAddress2").Value <> "") Then
+                        sbSupplierAddress.Append(SupplierNode.Attributes("SPAddress2").Value & "," & vbCrLf)
                     End If
 
-                    If POValidityDays.Attributes("SPAddress3").Value <> "" Then
-                        sbStoreAddress.Append(POValidityDays.Attributes("SPAddress3").Value & "," & vbCrLf)
+                    If SupplierNode.Attributes("SPAddress3").Value <> "" Then
+                        sbSupplierAddress.Append(SupplierNode.Attributes("SPAddress3").Value & "," & vbCrLf)
                     End If
-                    If POValidityDays.Attributes("SPLandLine").Value <> "" Then
-                        sbStoreAddress.Append(POValidityDays.Attributes("SPLandLine").Value)
+                    If SupplierNode.Attributes("SPLandLine").Value <> "" Then
+                        sbSupplierAddress.Append(SupplierNode.Attributes("SPLandLine").Value)
                     End If
 
                     ' Unlike the store block, the supplier pincode is not checked for "0".
-                    If POValidityDays.Attributes("SPCityName").Value <> "" And POValidityDays.Attributes("SPPinCode").Value <> "" Then
-                        sbStoreAddress.Append(POValidityDays.Attributes("SPCityName").Value & "- " & POValidityDays.Attributes("SPPinCode").Value & vbCrLf)
-                    ElseIf (POValidityDays.Attributes("SPCityName").Value <> "") And (POValidityDays.Attributes("SPPinCode").Value = "") Then
-                        sbStoreAddress.Append(POValidityDays.Attributes("SPCityName").Value & "," & vbCrLf)
-                    ElseIf (POValidityDays.Attributes("SPCityName").Value = "") And (POValidityDays.Attributes("SPPinCode").Value <> "") Then
-                        sbStoreAddress.Append(POValidityDays.Attributes("SPPinCode").Value & "," & vbCrLf)
+                    If SupplierNode.Attributes("SPCityName").Value <> "" And SupplierNode.Attributes("SPPinCode").Value <> "" Then
+                        sbSupplierAddress.Append(SupplierNode.Attributes("SPCityName").Value & "- " & SupplierNode.Attributes("SPPinCode").Value & vbCrLf)
+                    ElseIf (SupplierNode.Attributes("SPCityName").Value <> "") And (SupplierNode.Attributes("SPPinCode").Value = "") Then
+                        sbSupplierAddress.Append(SupplierNode.Attributes("SPCityName").Value & "," & vbCrLf)
+                    ElseIf (SupplierNode.Attributes("SPCityName").Value = "") And (SupplierNode.Attributes("SPPinCode").Value <> "") Then
+                        sbSupplierAddress.Append(SupplierNode.Attributes("SPPinCode").Value & "," & vbCrLf)
                     End If
 
-                    If POValidityDays.Attributes("SPLandLine").Value <> "" Then
-                        sbStoreAddress.Append(" Phone No : " & POValidityDays.Attributes("SPLandLine").Value & vbCrLf)
-                    ElseIf POValidityDays.Attributes("SPMobile").Value <> "" Then
-                        sbStoreAddress.Append(" Phone No : " & POValidityDays.Attributes("SPMobile").Value & vbCrLf)
+                    If SupplierNode.Attributes("SPLandLine").Value <> "" Then
+                        sbSupplierAddress.Append(" Phone No : " & SupplierNode.Attributes("SPLandLine").Value & vbCrLf)
+                    ElseIf SupplierNode.Attributes("SPMobile").Value <> "" Then
+                        sbSupplierAddress.Append(" Phone No : " & SupplierNode.Attributes("SPMobile").Value & vbCrLf)
                     End If
 
                     ' The validity date is the PO date plus POValidityDays from the supplier, printed
                     ' as dd/MM/yyyy. For example, 15 validity days move the date 15 days past the PO
                     ' date. A value of 0 leaves CellPOValid unset here.
-                    If POValidityDays.Attributes("POValidityDays").Value <> 0 Then
-                        Podate7 = Web.Help.Helper.DateFormat(CStr(DsPO.Tables(0).Rows(0)("PODate")))
-                        POValidityDate = Podate7.AddDays(POValidityDays.Attributes("POValidityDays").Value)
+                    If SupplierNode.Attributes("POValidityDays").Value <> 0 Then
+                        OrderDate = Web.Help.Helper.DateFormat(CStr(DsPO.Tables(0).Rows(0)("PODate")))
+                        POValidityDate = OrderDate.AddDays(SupplierNode.Attributes("POValidityDays").Value)
                         Xtrareport.CellPOValid.Text = Format(CDate(POValidityDate), "dd/MM/yyyy")
 
                     End If
 
 
-                    If POValidityDays.Attributes("TDCSTNumber").Value <> "" Then
-                        Xtrareport.CellsuppCST.Text = POValidityDays.Attributes("TDCSTNumber").Value
+                    If SupplierNode.Attributes("TDCSTNumber").Value <> "" Then
+                        Xtrareport.CellsuppCST.Text = SupplierNode.Attributes("TDCSTNumber").Value
                     End If
-                    If POValidityDays.Attributes("TDTINNumber").Value <> "" Then
-                        Xtrareport.CellSupplVATANDLST.Text = POValidityDays.Attributes("TDTINNumber").Value
+                    If SupplierNode.Attributes("TDTINNumber").Value <> "" Then
+                        Xtrareport.CellSupplVATANDLST.Text = SupplierNode.Attributes("TDTINNumber").Value
                     End If
 
-                    Xtrareport.XrCellToSuppAddress.Text = sbStoreAddress.ToString()
+                    Xtrareport.XrCellToSuppAddress.Text = sbSupplierAddress.ToString()
                 End If
 
                 Dim imgPath As String
@@ -360,7 +360,7 @@ Public Class BrareNor : Implements IPOPrint
                 ' The presence of the header column gates this cell, but the value is read from
                 ' the supplier's PODLeadTime attribute.
                 If DsPO.Tables(0).Columns.Contains("PODLeadTime") Then
-                    Xtrareport.CellPaymentTerms.Text = POValidityDays.Attributes("PODLeadTime").Value & " (Credit Days)"
+                    Xtrareport.CellPaymentTerms.Text = SupplierNode.Attributes("PODLeadTime").Value & " (Credit Days)"
                 End If
 
                 ' This runs after the validity calculation above. When the header has
