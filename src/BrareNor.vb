@@ -134,11 +134,11 @@ Public Class BrareNor : Implements IPOPrint
                     StoreXml = Fennoren.Web.Util4POPrint.POPrintHelper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", Print_StoreCode)
                     ' A response without a StoreDetails element is treated as a failure. The
                     ' thrown message carries the header text and the procedure name.
-                    If ((StoreXml.Contains("<StoreDetails>"))) Then
+                    If StoreXml.Contains("<StoreDetails>") Then
                         dtStore = New XmlDocument()
                         dtStore.LoadXml(StoreXml)
                     Else
-                        Throw New ApplicationException(HeaderXml & " " & "-" & " " & "ssp_GetStoreDetails4PrintOut")
+                        Throw New ApplicationException(HeaderXml & " - ssp_GetStoreDetails4PrintOut")
                     End If
                 End If
                 ' Without a store code there are no store details, and the store cells keep their
@@ -239,17 +239,17 @@ Public Class BrareNor : Implements IPOPrint
                     SupplierXml = Fennoren.Web.Util4POPrint.POPrintHelper.GetResult4StoredProcedure("ssp_GetSupplierDetails4PrintOut", supplierCode)
                     ' As with the store lookup, a response without a SupplierDetails element
                     ' raises an ApplicationException.
-                    If ((SupplierXml.Contains("<SupplierDetails>"))) Then
+                    If SupplierXml.Contains("<SupplierDetails>") Then
                         dtSupplier = New XmlDocument()
                         dtSupplier.LoadXml(SupplierXml)
                     Else
-                        Throw New ApplicationException(HeaderXml & " " & "-" & " " & "ssp_GetSupplierDetails4PrintOut")
+                        Throw New ApplicationException(HeaderXml & " - ssp_GetSupplierDetails4PrintOut")
                     End If
 
                 End If
 
                 Dim SupplierNode As XmlNode
-                Dim POValidityDate As String
+                Dim POValidityDate As Date
 
                 Dim OrderDate As Date
 
@@ -303,7 +303,7 @@ Public Class BrareNor : Implements IPOPrint
                     If SupplierNode.Attributes("POValidityDays").Value <> 0 Then
                         OrderDate = Web.Help.Helper.DateFormat(CStr(DsPO.Tables(0).Rows(0)("PODate")))
                         POValidityDate = OrderDate.AddDays(SupplierNode.Attributes("POValidityDays").Value)
-                        Xtrareport.CellPOValid.Text = Format(CDate(POValidityDate), "dd/MM/yyyy")
+                        Xtrareport.CellPOValid.Text = Format(POValidityDate, "dd/MM/yyyy")
 
                     End If
 
